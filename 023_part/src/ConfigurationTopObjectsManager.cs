@@ -296,7 +296,7 @@ public class ConfigurationTopObjectsManager : BusinessObjectManager
       l_bsq = null;
 
       s_bsq_ObjectsList = new BaanSqlQuerySpec(
-   "select tscfg200.* From tscfg200 where tscfg200._index1 inrange {:Configuration , :Object , :ObjectNumber} and {:Configuration , :Object , :ObjectNumber}",
+   "select tscfg200.* From tscfg200 where tscfg200._index1 inrange {:ccfg , :crob , :oseq} and {:ccfg , :crob , :oseq}",
                                        "ObjectsList",
                                        l_bsq,
                                        null);

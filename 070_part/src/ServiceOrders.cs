@@ -1479,7 +1479,7 @@ public class ServiceOrders : BusinessObject {
         TAG_Initials = "initials";
         TAG_FirstName = "firstname";
         TAG_BeforeSurname = "beforesurname";
-        TAG_Surname = "surname";
+        TAG_Surname = "Surname";
         TAG_ReferenceA = "refa";
         TAG_ReferenceB = "refb";
         TAG_InvoiceToBusinessPartner = "itbp";
