@@ -27,6 +27,9 @@ public class CalendarLines : BusinessObject {
     private static Type[] s_typeElements;
     private static string _TYPE_NAME;
 
+    public CalendarLines() : base(_TYPE_NAME) {
+    }
+
     public CalendarLines(BusinessObject bo) : base(bo) {
     }
 

@@ -8,14 +8,17 @@
 //     </call>
 //   </erp>
 // Queries: the rows of the first table of the FROM list, in file order, filtered by the query's
-// parameter specs (the spec's column, or the column named like the spec; names starting with
-// From/To bound an inclusive range, others compare by the operator before :name in the query,
-// else equal; compared as the spec's type), joined to the rows that "refers to" names (the first
+// parameter specs (the spec's column, or the column compared with :name in the query, or the
+// column named like the spec; names starting with From/To bound an inclusive range, others
+// compare by the operator before :name in the query, else equal; compared as the spec's type), joined to the rows that "refers to" names (the first
 // rows whose first N columns, or the named column, equal the referring values), ordered by
-// "order by", cut by "as set with N rows", and sub-layout queries run per row.
+// "order by", cut by "as set with N rows", and sub-layout queries run per row (each parameter from
+// the row's column named like it or like its spec's column, else the outer query's same-named one).
 // Conditions NOT evaluated: comparisons with constants or enum values (tcyesno.yes, "in (...)"),
 // comparisons of two columns, conditions on a placeholder that has no parameter spec (075's
-// :danch), "unref" modes (a missing referred row just leaves its columns out), and compound
+// :danch), "unref" modes (a missing referred row just leaves its columns out), parameters the
+// query text does not name (056's listCalendarCodes), parameters with no column in their spec and
+// no column of their name (056's availability-type bounds of an index range), and compound
 // index ranges are bounded per column, not as one composite key.
 // ERP function calls: the stored result of the same method whose <in> values equal the call's
 // input parameters (scalar ones compared as their type, business objects by their elements);
@@ -85,12 +88,9 @@ namespace OpenWorld.Adapter
 				throw new BoiException("Query " + spec.Name + " has no result type");
 			string[] from = q.Groups["from"].Value.Split(',').Select(t => t.Trim()).ToArray();
 			string where = q.Groups["where"].Value;
+			bool[] named = spec.Parameters.Select(p => Regex.IsMatch(sql, ":" + Regex.Escape(p.Name) + @"\b", RegexOptions.IgnoreCase)).ToArray();
 			foreach (Spec.BaanSqlQueryParameterSpec p in spec.Parameters)
-			{
-				if (!Regex.IsMatch(sql, ":" + Regex.Escape(p.Name) + @"\b", RegexOptions.IgnoreCase))
-					throw new BoiException("Query " + spec.Name + ": parameter " + p.Name + " is not in the query");
 				Compare(p.DataType, "", "", spec.Name + "." + p.Name);
-			}
 
 			List<Row> rows = new List<Row>();
 			foreach (XElement main in db.Elements(from[0]))
@@ -101,7 +101,7 @@ namespace OpenWorld.Adapter
 					Join(db, row, from, r.Groups["left"].Value, r.Groups["right"].Value);
 				bool keep = true;
 				for (int i = 0; i < args.Length && keep; i++)
-					keep = Holds(spec, spec.Parameters[i], sql, row, BusinessObject.ToText(args[i]));
+					keep = !named[i] || Holds(spec, spec.Parameters[i], sql, row, BusinessObject.ToText(args[i]));
 				if (keep)
 					rows.Add(row);
 			}
@@ -127,7 +127,7 @@ namespace OpenWorld.Adapter
 					bo.d.Attributes[a.Name.LocalName] = a.Value;
 				if (spec.layoutDef != null)
 					foreach (Spec.BaanSqlQuerySubLayoutSpec sub in spec.layoutDef.SubLayouts)
-						SubQuery(db, bo, sub, columns);
+						SubQuery(db, bo, sub, columns, spec, args);
 				result.Add(bo);
 			}
 			return result;
@@ -177,18 +177,19 @@ namespace OpenWorld.Adapter
 		static bool Holds(Spec.BaanSqlQuerySpec spec, Spec.BaanSqlQueryParameterSpec p, string sql, Row row, string arg)
 		{
 			string placeholder = ":" + Regex.Escape(p.Name) + @"\b";
-			string[] col = Column(p.Column ?? p.Name);
-			string value = row.Value(col[0], col[1]) ?? "";
+			Match m = Regex.Match(sql, @"(?:(?<col>[\w.]+)\s*)?(?<op>>=|<=|<>|!=|>|<|=)\s*" + placeholder, RegexOptions.IgnoreCase);
+			string[] col = Column(p.Column ?? (m.Groups["col"].Success ? m.Groups["col"].Value : p.Name));
+			string value = row.Value(col[0], col[1]);
+			if (value == null && p.Column == null)
+				return true;
+			value = value ?? "";
 			string op;
 			if (p.Name.StartsWith("from", StringComparison.OrdinalIgnoreCase))
 				op = ">=";
 			else if (p.Name.StartsWith("to", StringComparison.OrdinalIgnoreCase))
 				op = "<=";
 			else
-			{
-				Match m = Regex.Match(sql, @"(>=|<=|<>|!=|>|<|=)\s*" + placeholder, RegexOptions.IgnoreCase);
-				op = m.Success ? m.Groups[1].Value : "=";
-			}
+				op = m.Success ? m.Groups["op"].Value : "=";
 			int c = Compare(p.DataType, value, arg, spec.Name + "." + p.Name);
 			switch (op)
 			{
@@ -267,12 +268,19 @@ namespace OpenWorld.Adapter
 			return columns;
 		}
 
-		static void SubQuery(XElement db, BusinessObject parent, Spec.BaanSqlQuerySubLayoutSpec sub, Dictionary<string, string> columns)
+		static void SubQuery(XElement db, BusinessObject parent, Spec.BaanSqlQuerySubLayoutSpec sub, Dictionary<string, string> columns, Spec.BaanSqlQuerySpec outer, object[] outerArgs)
 		{
 			BusinessObject.Reg reg = parent.d.Info.ByTag(sub.Layout.Tag);
 			if (reg == null)
 				throw new BoiException("Sub-layout " + sub.Layout.Tag + " is no member of " + parent.d.Info.TypeName);
-			object[] args = sub.Query.Parameters.Select(p => { string v; return (object)(columns.TryGetValue(p.Name, out v) ? v : ""); }).ToArray();
+			object[] args = sub.Query.Parameters.Select(p =>
+			{
+				string v;
+				if (columns.TryGetValue(p.Name, out v) || (p.Column != null && columns.TryGetValue(Column(p.Column)[1], out v)))
+					return v;
+				int i = Array.FindIndex(outer.Parameters, o => o.Name == p.Name);
+				return i >= 0 ? outerArgs[i] : "";
+			}).ToArray();
 			foreach (BusinessObject e in Query(db, sub.Query, args, parent.ElementType(reg)))
 			{
 				if (reg.Vector >= 0)
