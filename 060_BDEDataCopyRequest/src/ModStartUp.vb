@@ -41,6 +41,9 @@ Module ModStartUp
         ' index error, logged by ErrHand, and nothing is sent.
         cmdLineArr = Split(sCmd, "||")
         m_LogLevel = 1 ' Default Log level
+        ' Errors before the log path field is read go to the log beside the program.
+        g_LOGPATH = My.Application.Info.DirectoryPath
+        LOGFILENAME = "BDERequestLog.log"
 
         sCmdLine = "reading each entry in cmd"
         sProduceID = cmdLineArr(0)

@@ -573,6 +573,7 @@ Public Class XMLToDBUpdate
         Dim sCmdDelete As String = ""
 
         Dim sSelectStmt As String = ""
+        Dim sRowActionType As String = ""
         Dim oSQLCmd As New CMDSQL
         MakeSQL = oSQLCollection
 
@@ -608,15 +609,15 @@ Public Class XMLToDBUpdate
                     sUpdateSQL = sUpdateSQL & "upd_flag=0 "
 
 
-                    ' sBDEName and sTempSQL still hold the values of the row being closed here,
-                    ' because they are reassigned only after this block.
+                    ' sBDEName, sTempSQL and sRowActionType still hold the values of the row being
+                    ' closed here, because they are reassigned only after this block.
                     sWhereSQL = PrepareWhereCondition(sBDEName, sTempSQL, iRowCount, oFieldsCollection, sSelectStmt)
 
                     oSQLCmd.eType = ""
 
                     ' A delete fills only sDeleteStmt and leaves sSelectStmt empty. That empty
                     ' select is what makes ExecuteSQLCommands run the bare DELETE.
-                    If g_BDEActionTaken = "delete" Or oTempTableData.BDEActionType = "delete" Then
+                    If g_BDEActionTaken = "delete" Or sRowActionType = "delete" Then
                         oSQLCmd.sDeleteStmt = sCmdDelete & " " & sWhereSQL & sOracleDelimitor
                         oSQLCmd.sUpdateStmt = ""
                         oSQLCmd.sInsertStmt = ""
@@ -633,6 +634,7 @@ Public Class XMLToDBUpdate
                 End If
 
                 sBDEName = oTempTableData.BDEName
+                sRowActionType = oTempTableData.BDEActionType
                 sTempSQL = oTempTableData.DBTableName
                 sCheckPoint = "calling AppendFieldNameAndValuesToSQL()"
                 AppendFieldNameAndValuesToSQL(sTempSQL, _
@@ -824,8 +826,9 @@ Public Class XMLToDBUpdate
             g_MappingSchemaColl = New Collection
             sCheckPoint = "creating command"
             oCommand = g_Connection.CreateCommand()
-            ' Only "1" loads BStudio rows; any other value loads BOLBOR rows.
-            If oSSSFileCollection("implementationtype") = "1" Then
+            ' Loads the rows of the implementation type Initalize chose: BOLBOR for "0", BStudio
+            ' for any other value.
+            If iImplimentationType = General.IMPLIMENTATIONTYPE.BSTUDIO Then
                 oCommand.CommandText = "SELECT * FROM tsERPBDEDBMAPLN where implementationType ='BStudio' or implementationType ='COMMON'"
             Else
                 oCommand.CommandText = "SELECT * FROM tsERPBDEDBMAPLN where implementationType ='BOLBOR' or implementationType ='COMMON'"
