@@ -123,6 +123,8 @@ namespace OpenWorld.Adapter
 				Dictionary<string, string> columns = Select(row, q.Groups["sel"].Value);
 				BusinessObject bo = BusinessObject.Create(type);
 				bo.Fill(columns);
+				// A composite column (a row element holding elements) fills the sub-element of its tag.
+				bo.Fill(new XElement("row", row.Tables[row.Main].Elements().Where(e => e.HasElements && columns.ContainsKey(e.Name.LocalName))));
 				foreach (XAttribute a in row.Tables[row.Main].Attributes())
 					bo.d.Attributes[a.Name.LocalName] = a.Value;
 				if (spec.layoutDef != null)
