@@ -5,11 +5,11 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
-dotnet build All.slnx -v q -nologo
+dotnet build All.slnx -v q -nologo -clp:ErrorsOnly
 DBDIR="$(mktemp -d)"
 eval "$(bash db/start-mariadb.sh -d "$DBDIR")"
 trap 'bash db/start-mariadb.sh --stop -d "$DBDIR" >/dev/null 2>&1 || true' EXIT
-xvfb-run -a dotnet test All.slnx --no-build -v q -nologo 2>&1 | tee "$DBDIR/test.log"
+xvfb-run -a dotnet test All.slnx --no-build -nologo 2>&1 | tee "$DBDIR/test.log"
 status=${PIPESTATUS[0]}
 # One closing line for the whole run: N passed, N failed
 awk '/^(Passed|Failed)!/ { for (i = 1; i <= NF; i++) { if ($i == "Passed:") p += $(i+1); if ($i == "Failed:") f += $(i+1) } }

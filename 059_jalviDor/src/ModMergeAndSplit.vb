@@ -3,7 +3,6 @@ Option Explicit On
 Imports System.Data.Odbc
 
 Module ModMergeAndSplit
-    Private Declare Function GetPrivateProfileSection Lib "kernel32" Alias "GetPrivateProfileSectionA" (ByVal lpAppName As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
 
     Public Function ExecuteMergeAndSplit(ByRef SSSFileWithPath As String)
         Dim sPropertiesSettings As String
@@ -36,7 +35,7 @@ Err_ExecuteMergeAndSplit:
             sMnSAppDB_Pwd = EncodePWD(.GetAttributeValueFromSSS(sApp, "password"))
             iispdbflag = .GetAttributeValueFromSSS(sApp, "ldbp")
             If CDbl(.GetAttributeValueFromSSS(sApp, "ldbp")) = 2 Then
-                sMnSAppDB_DSN = frmConfigurationSelector.getTNSName(sMnSAppDB_DSN, sMnSAppDB_UserID, sMnSAppDB_Pwd)
+                sMnSAppDB_DSN = frmConfigurationSelector.getTNSName(.GetAttributeValueFromSSS(sApp, "dsn"), sMnSAppDB_UserID, sMnSAppDB_Pwd)
             Else
                 sMnSAppDB_DSN = .GetAttributeValueFromSSS(sApp, "dsn")
             End If
@@ -106,6 +105,29 @@ Err_handler:
         swSection.Write(sSectionReturn)
         swSection.Close()
         WriteSectionToMNSFile = True
+    End Function
+
+    ''' <summary>
+    ''' Writes the merge-and-split file lib\sFilename: the lines of the mobile service file under
+    ''' [SMS], then those of the scheduler file under [SS], each section marked with mns=1.
+    ''' </summary>
+    Public Function createSSSFileforMergeAndSplit(ByVal sSMSFile As String, ByVal sSSFile As String, ByVal sFilename As String) As Boolean
+        Dim swFile As System.IO.StreamWriter
+        Dim sLine As String
+
+        swFile = System.IO.File.CreateText(My.Application.Info.DirectoryPath & "\lib\" & sFilename)
+        swFile.WriteLine("[SMS]")
+        For Each sLine In System.IO.File.ReadAllLines(sSMSFile)
+            If Trim(sLine) <> "" Then swFile.WriteLine(sLine)
+        Next
+        swFile.WriteLine("mns=1")
+        swFile.WriteLine("[SS]")
+        For Each sLine In System.IO.File.ReadAllLines(sSSFile)
+            If Trim(sLine) <> "" Then swFile.WriteLine(sLine)
+        Next
+        swFile.WriteLine("mns=1")
+        swFile.Close()
+        createSSSFileforMergeAndSplit = True
     End Function
 
     Private Function ExecuteDispatcher() As Boolean
@@ -224,8 +246,8 @@ ErrorHanlder:
     End Function
 
     Private Function IsInsideFolder(ByVal sPath As String, ByVal sBaseDir As String) As Boolean
-        Dim sBase As String = System.IO.Path.GetFullPath(sBaseDir).TrimEnd("\"c) & "\"
-        Dim sFull As String = System.IO.Path.GetFullPath(sPath).TrimEnd("\"c) & "\"
+        Dim sBase As String = System.IO.Path.GetFullPath(sBaseDir).TrimEnd(System.IO.Path.DirectorySeparatorChar) & System.IO.Path.DirectorySeparatorChar
+        Dim sFull As String = System.IO.Path.GetFullPath(sPath).TrimEnd(System.IO.Path.DirectorySeparatorChar) & System.IO.Path.DirectorySeparatorChar
         Return sFull.StartsWith(sBase, StringComparison.OrdinalIgnoreCase) AndAlso sFull.Length > sBase.Length
     End Function
 End Module

@@ -30,9 +30,6 @@ Module ShellProcess
 	End Structure
 	
 	
-	Public Declare Function WaitForSingleObject Lib "kernel32" (ByVal hHandle As Integer, ByVal dwMilliseconds As Integer) As Integer
-	Public Declare Function CreateProcessA Lib "kernel32" (ByVal lpApplicationName As Integer, ByVal lpCommandLine As String, ByVal lpProcessAttributes As Integer, ByVal lpThreadAttributes As Integer, ByVal bInheritHandles As Integer, ByVal dwCreationFlags As Integer, ByVal lpEnvironment As Integer, ByVal lpCurrentDirectory As Integer, ByRef lpStartupInfo As STARTUPINFO, ByRef lpProcessInformation As PROCESS_INFORMATION) As Integer
-	Public Declare Function CloseHandle Lib "kernel32" (ByVal hObject As Integer) As Integer
 	Public Declare Sub ExitProcess Lib "kernel32" (ByVal uExitCode As Integer)
 	Public Const NORMAL_PRIORITY_CLASS As Integer = &H20
 	Public Const INFINITE As Short = -1

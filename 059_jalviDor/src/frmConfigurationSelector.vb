@@ -721,8 +721,9 @@ ErrorHandler:
 
     End Sub
     ''' <summary>
-    ''' Opens an ODBC connection with the given DSN, user and password. On error it shows the
-    ''' message and returns an empty string.
+    ''' Opens an ODBC connection with the given DSN, user and password and returns the server name
+    ''' the connection reports (the TNS name on Oracle). On error it shows the message and returns
+    ''' an empty string.
     ''' </summary>
     Public Function getTNSName(ByVal sDSNname As Object, ByVal sUsername As Object, ByVal sPassword As Object) As String
         Dim conStr As String
@@ -731,6 +732,7 @@ ErrorHandler:
         Dim myConnection As New OdbcConnection(conStr)
 
         myConnection.Open()
+        getTNSName = myConnection.DataSource
         Exit Function
 Errhandler:
         MsgBox(Err.Description)

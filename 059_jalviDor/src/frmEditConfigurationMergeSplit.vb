@@ -4,12 +4,6 @@ Friend Class frmEditConfigurationMergeSplit
     Inherits System.Windows.Forms.Form
     Dim intflg As Short
 
-    ''' <summary>
-    ''' The A aliases pass strings as ANSI, so characters outside the system code page may not
-    ''' survive a write and read back.
-    ''' </summary>
-    Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
-    Private Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
 
     ''' <summary>
     ''' Cancel closes without writing anything to the file.

@@ -7,11 +7,6 @@ Option Explicit On
 Friend Class frmMergeAndSplit
 	Inherits System.Windows.Forms.Form
 	
-    ''' <summary>
-    ''' Win32 profile write, ANSI variant; it creates the file, section or key when absent and
-    ''' returns zero on failure.
-    ''' </summary>
-    Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     Private Sub BtnCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BtnCancel.Click
 		Me.Close()
