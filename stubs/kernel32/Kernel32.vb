@@ -4,7 +4,6 @@
 ' behaviour its callers rely on.
 Option Strict Off
 Option Explicit On
-Imports System.Collections.Generic
 Imports System.IO
 
 Module Kernel32

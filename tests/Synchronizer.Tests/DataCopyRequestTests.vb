@@ -1,4 +1,3 @@
-Imports System.Diagnostics
 
 ''' <summary>
 ''' BDEDataCopyRequest run as the synchronizer's instance handler starts it, with one argument of

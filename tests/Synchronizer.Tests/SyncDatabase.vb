@@ -1,5 +1,4 @@
 Imports System.Data.Odbc
-Imports System.Diagnostics
 
 ''' <summary>
 ''' The test database "synctest" with SampleData.sql loaded, on the MariaDB server that

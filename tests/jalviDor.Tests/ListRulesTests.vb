@@ -1,4 +1,3 @@
-Imports System.Linq
 
 ''' <summary>Rules that the list and the files rest on.</summary>
 Public Class ListRulesTests

@@ -1,4 +1,3 @@
-Imports System.Linq
 
 ''' <summary>
 ''' Run (plain and merge-and-split), merge and split of two configurations and the editor of a

@@ -1,6 +1,4 @@
 Imports System.Collections.Concurrent
-Imports System.Collections.Generic
-Imports System.Linq
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
