@@ -178,10 +178,15 @@ Err_handler:
         While odbcRd.Read
             sPublisherBC = Trim(odbcRd.Item("publisherBC"))
             sClientBC = Trim(odbcRd.Item("BCName"))
-            dRow = datRetTable.NewRow
-            dRow("PublisherBusComp") = sPublisherBC
-            dRow("ClientBusComp") = sClientBC
-            datRetTable.Rows.Add(dRow)
+            aRow = datRetTable.Select("PublisherBusComp='" & Replace(sPublisherBC, "'", "''") & "'")
+            If aRow.Length = 0 Then
+                dRow = datRetTable.NewRow
+                dRow("PublisherBusComp") = sPublisherBC
+                dRow("ClientBusComp") = sClientBC
+                datRetTable.Rows.Add(dRow)
+            Else
+                aRow(0)("ClientBusComp") = aRow(0)("ClientBusComp") & ";" & sClientBC
+            End If
         End While
         odbcRd.Close()
         odbcConn.Close()

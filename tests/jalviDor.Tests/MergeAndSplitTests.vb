@@ -41,9 +41,9 @@ Public Class MergeAndSplitTests
     End Sub
 
     <Fact>
-    Public Sub Run_MergeAndSplitConfigurationStartsBothSectionsTheServerAndADispatcherPerPublisher()
+    Public Sub Run_MergeAndSplitConfigurationStartsBothSectionsTheServerAndADispatcherPerPublisherWithClientsOfBothDatabases()
         Sql("syncdb1", "DELETE FROM S3BCDETAILS")
-        Sql("syncdb1", "INSERT INTO S3BCDETAILS (tableid, productID, BCname, publisherBC) VALUES (230, '4009', 'MSClient', 'PUB'), (240, '4009', 'MSClient', 'PUB')")
+        Sql("syncdb1", "INSERT INTO S3BCDETAILS (tableid, productID, BCname, publisherBC) VALUES (230, '4009', 'MSClient1', 'PUB'), (240, '4009', 'MSClient2', 'PUB')")
         Sql("syncdb2", "DELETE FROM S3BCDETAILS")
         Sql("syncdb2", "INSERT INTO S3BCDETAILS (tableid, productID, BCname, publisherBC) VALUES (203, '1028', 'SSClient', 'PUB')")
         NewLib(New String() {"mns.sss", "[SMS]"}.Concat(Mobile.Skip(1)).Concat({"[SS]"}).Concat(Scheduler.Skip(1)).ToArray())
@@ -60,8 +60,8 @@ Public Class MergeAndSplitTests
                                        "product=1028 dsn=syncdb2 user=sync password=syncpw dbtype=1"},
                                       File.ReadAllLines(Path.Combine(AppDir, "RunServer.log")))
                          Dim sDispatcher As String = Path.Combine(AppDir, "OAComponents", "PUB")
-                         Assert.Contains("consumers=MSClient;SSClient", File.ReadAllLines(Path.Combine(sDispatcher, "eventdispatcher.properties")))
-                         WaitFor(Function() ReadIfThere(Path.Combine(sDispatcher, "eventdispatcher.log")).Contains("dispatching PUB to MSClient, SSClient"), "the dispatcher of PUB")
+                         Assert.Contains("consumers=MSClient1;MSClient2;SSClient", File.ReadAllLines(Path.Combine(sDispatcher, "eventdispatcher.properties")))
+                         WaitFor(Function() ReadIfThere(Path.Combine(sDispatcher, "eventdispatcher.log")).Contains("dispatching PUB to MSClient1, MSClient2, SSClient"), "the dispatcher of PUB")
                      End Sub)
     End Sub
 
