@@ -29,9 +29,22 @@ if [ -z "${ODBCINI:-}" ]; then
   eval "$(bash "$repo/db/start-mariadb.sh" -d "$app/db")"
 fi
 
+# Mono sizes each form by its font as measured here. Where Nimbus Sans (fonts-urw-base35, which
+# ghostscript brings) stands in for the forms' Arial, Mono measures it 11 pixels high against the
+# designers' 14, shrinks the forms to fit, and the labels' and buttons' texts no longer fit and are
+# not drawn. Arial is given DejaVu Sans, the font that stands in for the labels' Tahoma.
+cat > "$app/fonts.conf" <<'EOF'
+<?xml version="1.0"?>
+<fontconfig>
+  <include ignore_missing="yes">/etc/fonts/fonts.conf</include>
+  <match><test name="family"><string>Arial</string></test>
+    <edit name="family" mode="assign" binding="strong"><string>DejaVu Sans</string></edit></match>
+</fontconfig>
+EOF
+
 cd "$app"
 # The program finds iBSrvSyn.exe, RunServer.bat and java on PATH, MyLDAP through CLASSPATH.
-export MONO_IOMAP=all CLASSPATH="$app" PATH="$app:$PATH"
+export MONO_IOMAP=all CLASSPATH="$app" PATH="$app:$PATH" FONTCONFIG_FILE="$app/fonts.conf"
 if [ -n "${DISPLAY:-}" ]; then
   exec mono jalviDor.exe
 else
