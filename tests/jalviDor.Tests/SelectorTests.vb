@@ -169,7 +169,7 @@ Public Class SelectorTests
                                        sTitle = DirectCast(w, frmAbout).lblTitle.Text
                                        Click("OK")(w)
                                    End Sub)
-                         Assert.Equal("iGaldera Service Synchronizer - Configuration Selector", sTitle)
+                         Assert.Equal(GetI18NString("SLBL0372"), sTitle)
                      End Sub)
     End Sub
 
