@@ -71,7 +71,7 @@ public class ServerRunsManager : BusinessObjectManager {
 			new BusinessObjectManager.BaanSqlQueryParameterSpec ("thisSynchronizationObject", "string", "danch210.serv"), 
 				new BusinessObjectManager.BaanSqlQueryParameterSpec ("thisSynchronizationMethod", "ui1", "danch220.smet")
 		});
-		s_bsq_list = new BusinessObjectManager.BaanSqlQuerySpec ("select danch220.* from danch220 where danch220._index1 inrange {:fromSynchronizationObject,:fromSynchronizationMethod,:fromServerRun} and {:toSynchronizationObject,:toSynchronizationMethod,:toServerRun} and danch220.stat = :danch", "list", v_layout, Type.GetType ("ServerRuns"));
+		s_bsq_list = new BusinessObjectManager.BaanSqlQuerySpec ("select danch220.* from danch220 where danch220._index1 inrange {:fromSynchronizationObject,:fromSynchronizationMethod,:fromServerRun} and {:toSynchronizationObject,:toSynchronizationMethod,:toServerRun}", "list", v_layout, Type.GetType ("ServerRuns"));
 		s_bsq_list.setParameters (new BusinessObjectManager.BaanSqlQueryParameterSpec[] {
 			new BusinessObjectManager.BaanSqlQueryParameterSpec ("fromSynchronizationObject", "string", "danch210.serv"), 
 				new BusinessObjectManager.BaanSqlQueryParameterSpec ("toSynchronizationObject", "string", "danch210.serv"), 
