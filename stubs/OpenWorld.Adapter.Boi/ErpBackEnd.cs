@@ -15,14 +15,14 @@
 // "order by", cut by "as set with N rows", and sub-layout queries run per row (each parameter from
 // the row's column named like it or like its spec's column, else the outer query's same-named one).
 // Conditions NOT evaluated: comparisons with constants or enum values (tcyesno.yes, "in (...)"),
-// comparisons of two columns, conditions on a placeholder that has no parameter spec (075's
-// :danch), "unref" modes (a missing referred row just leaves its columns out), parameters the
-// query text does not name (056's listCalendarCodes), parameters with no column in their spec and
+// comparisons of two columns, "unref" modes (a missing referred row just leaves its columns
+// out), parameters the query text does not name (056's listCalendarCodes), parameters with no column in their spec and
 // no column of their name (056's availability-type bounds of an index range), and compound
 // index ranges are bounded per column, not as one composite key.
 // ERP function calls: the stored result of the same method whose <in> values equal the call's
 // input parameters (scalar ones compared as their type, business objects by their elements);
-// none gives null. A query or call that does not fit its specs throws BoiException.
+// none gives null. A query or call that does not fit its specs, or names a placeholder that no
+// parameter spec binds, throws BoiException.
 using System;
 using System.Collections.Generic;
 using System.Globalization;
@@ -91,6 +91,9 @@ namespace OpenWorld.Adapter
 			bool[] named = spec.Parameters.Select(p => Regex.IsMatch(sql, ":" + Regex.Escape(p.Name) + @"\b", RegexOptions.IgnoreCase)).ToArray();
 			foreach (Spec.BaanSqlQueryParameterSpec p in spec.Parameters)
 				Compare(p.DataType, "", "", spec.Name + "." + p.Name);
+			foreach (Match h in Regex.Matches(where, @"(?<![\w.]):(\w+)"))
+				if (!spec.Parameters.Any(p => p.Name.Equals(h.Groups[1].Value, StringComparison.OrdinalIgnoreCase)))
+					throw new BoiException("Query " + spec.Name + " names :" + h.Groups[1].Value + ", which no parameter binds");
 
 			List<Row> rows = new List<Row>();
 			foreach (XElement main in db.Elements(from[0]))
