@@ -16,9 +16,9 @@
 // the row's column named like it or like its spec's column, else the outer query's same-named one).
 // Conditions NOT evaluated: comparisons with constants or enum values (tcyesno.yes, "in (...)"),
 // comparisons of two columns, "unref" modes (a missing referred row just leaves its columns
-// out), parameters the query text does not name (056's listCalendarCodes), parameters with no column in their spec and
-// no column of their name (056's availability-type bounds of an index range), and compound
-// index ranges are bounded per column, not as one composite key.
+// out), parameters the query text does not name (056's listCalendarCodes), parameters with no
+// column in their spec and no column of their name (056's availability-type bounds of an index
+// range), and compound index ranges are bounded per column, not as one composite key.
 // ERP function calls: the stored result of the same method whose <in> values equal the call's
 // input parameters (scalar ones compared as their type, business objects by their elements);
 // none gives null. A query or call that does not fit its specs, or names a placeholder that no
