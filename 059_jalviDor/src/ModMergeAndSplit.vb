@@ -8,7 +8,7 @@ Module ModMergeAndSplit
         Dim sPropertiesSettings As String
 
         On Error GoTo Err_ExecuteMergeAndSplit
-        SplitSSSFiles(SSSFileWithPath)
+        If SplitSSSFiles(SSSFileWithPath) = 0 Then Exit Function
 
         sPropertiesSettings = PrepareArgumentsForJavaServer("SMS")
         sPropertiesSettings = sPropertiesSettings & " " & PrepareArgumentsForJavaServer("SS")
@@ -49,8 +49,8 @@ Err_ExecuteMergeAndSplit:
         Dim intRetVal As Short
 
         intRetVal = 0
-        Call executeConsole(sFile, "SMS")
-        Call executeConsole(sFile, "SS")
+        If executeConsole(sFile, "SMS") = 0 Then Exit Function
+        If executeConsole(sFile, "SS") = 0 Then Exit Function
         SplitSSSFiles = 1
         Exit Function
 
@@ -69,7 +69,7 @@ Error_Handler:
 
         intRetVal = 0
 
-        strParameters = " /F " & strFile & "/C " & sApp
+        strParameters = " /F """ & strFile & """ /C " & sApp
 
 
         RetCode = Shell("iBSrvSyn.exe " & strParameters, vbNormalFocus)
@@ -96,9 +96,16 @@ Err_handler:
         sOutFile = My.Application.Info.DirectoryPath & "\lib\" & sFilename
         Const Max_Profile_String_Size As Integer = 350
         WriteSectionToMNSFile = False
-        sSectionReturn = Space(Max_Profile_String_Size)
+        Dim iSize As Integer = Max_Profile_String_Size
+        Dim iLen As Integer
 
-        Call GetPrivateProfileSection(sApp, sSectionReturn, Max_Profile_String_Size, strConfigFileNameWithPath)
+        Do
+            sSectionReturn = Space(iSize)
+            iLen = GetPrivateProfileSection(sApp, sSectionReturn, iSize, strConfigFileNameWithPath)
+            If iLen < iSize - 2 Then Exit Do
+            iSize = iSize * 2
+        Loop
+        sSectionReturn = Left(sSectionReturn, iLen)
         sSectionReturn = Replace(sSectionReturn, vbNullChar, vbCrLf)
 
         swSection = System.IO.File.CreateText(sOutFile)
@@ -200,7 +207,7 @@ Err_handler:
         ' select all the publisher and inbound client business components from the database
         odbcRd = odbcCmnd.ExecuteReader
         While odbcRd.Read
-            sPublisherBC = odbcRd.Item("publisherBC")
+            sPublisherBC = Trim(odbcRd.Item("publisherBC"))
             sClientBC = Trim(odbcRd.Item("BCName"))
             aRow = datRetTable.Select("PublisherBusComp='" & Replace(sPublisherBC, "'", "''") & "'")
             If aRow.Length = 0 Then
@@ -210,7 +217,7 @@ Err_handler:
                 datRetTable.Rows.Add(dRow)
             Else
                 oRetClientBC = aRow(0)("ClientBusComp")
-                If InStr(oRetClientBC, sClientBC) = 0 Then
+                If InStr(";" & oRetClientBC & ";", ";" & sClientBC & ";") = 0 Then
                     aRow(0)("ClientBusComp") = oRetClientBC & ";" & sClientBC
                 End If
             End If
