@@ -55,6 +55,7 @@ Module ShellProcess
 			lhProcess = WaitForSingleObject(udtProcess.hProcess, lTimeOut)
 		End If
 		lhProcess = CloseHandle(udtProcess.hProcess)
+		lhProcess = CloseHandle(udtProcess.hThread)
 	End Sub
 	
 	
@@ -161,13 +162,13 @@ ErrorHandler:
             odbcComm = SMSConnection.CreateCommand()
             odbcComm.CommandText = sSQL
             odbcComm.Parameters.AddWithValue("publisherBC", sPublisherBusComp)
-            odbcComm.ExecuteReader()
+            odbcComm.ExecuteNonQuery()
         Else
             Dim odbcComm As New System.Data.Odbc.OdbcCommand
             odbcComm = SSConnection.CreateCommand()
             odbcComm.CommandText = sSQL
             odbcComm.Parameters.AddWithValue("publisherBC", sPublisherBusComp)
-            odbcComm.ExecuteReader()
+            odbcComm.ExecuteNonQuery()
         End If
 
         Exit Function
