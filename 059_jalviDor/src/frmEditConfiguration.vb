@@ -658,6 +658,7 @@ WritePropertyToFile_err:
 
         DataChanged = False
         If PC.database <> Trim(txtdatabase.Text) Then DataChanged = True
+        If PC.DBMachineName <> Trim(txtmachine.Text) Then DataChanged = True
         If PC.dsn <> Trim(txtdsn.Text) Then DataChanged = True
         If PC.logdirectory <> Trim(txtLog.Text) Then DataChanged = True
         If PC.owbuscomponent <> Trim(txtconnection.Text) Then DataChanged = True
@@ -799,6 +800,7 @@ cmdBrowseWebDir_Click_Error:
         End If
         OdbcConn.Close()
 IsLNBackendErr:
+        If OdbcConn IsNot Nothing Then OdbcConn.Close()
         Exit Function
     End Function
 
