@@ -483,6 +483,7 @@ Partial Class frmEditConfigurationMergeSplit
         '
         Me.txtpassword_SS.Location = New System.Drawing.Point(128, 184)
         Me.txtpassword_SS.Name = "txtpassword_SS"
+        Me.txtpassword_SS.PasswordChar = "*"c
         Me.txtpassword_SS.Size = New System.Drawing.Size(201, 20)
         Me.txtpassword_SS.TabIndex = 15
         '
