@@ -3,6 +3,7 @@ Option Explicit On
 Friend Class frmEditConfigurationMergeSplit
     Inherits System.Windows.Forms.Form
     Dim intflg As Short
+    Dim blnSaveFailed As Boolean
 
 
     ''' <summary>
@@ -14,19 +15,24 @@ Friend Class frmEditConfigurationMergeSplit
     End Sub
 
     ''' <summary>
-    ''' The form closes after OK in every case. When validation fails, nothing is written to the
-    ''' file.
+    ''' The form closes after OK only when validation passes and every write succeeds. When
+    ''' validation fails, nothing is written to the file.
     ''' </summary>
     Private Sub bOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bOk.Click
         Dim strError As String
         If ValidateInputs() Then
             ' SMS is saved before SS. Each call writes only its own section, plus the shared
             ' checkbox settings.
+            blnSaveFailed = False
             SaveMergeAndSplitConfiguration("SMS", 0)
             SaveMergeAndSplitConfiguration("SS", 1)
+            If blnSaveFailed Then
+                MsgBox("The configuration file could not be written.", MsgBoxStyle.Critical)
+            Else
+                Me.Close()
+                Me.Dispose()
+            End If
         End If
-        Me.Close()
-        Me.Dispose()
     End Sub
 
     ''' <summary>
@@ -70,7 +76,7 @@ Friend Class frmEditConfigurationMergeSplit
         If Len(txtwebdirectory.Text) > 0 Then
             oBrowseFolder.SelectedPath = txtwebdirectory.Text
         Else
-            oBrowseFolder.SelectedPath = Application.ExecutablePath
+            oBrowseFolder.SelectedPath = Application.StartupPath
         End If
         oBrowseFolder.ShowDialog(Me)
 
@@ -82,7 +88,7 @@ Dialog_Command_Error:
         End If
     End Sub
 
-    Private Sub ComboPlatform_Change(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ComboPlatform.TextChanged
+    Private Sub ComboPlatform_Change(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ComboPlatform_SS.TextChanged
         ' When the scheduler platform shows the SLBL0259 entry, the database and server captions
         ' switch to the SLBL0285 and SLBL0509 pair.
         If ComboPlatform_SS.Text = GetI18NString("SLBL0259") Then
@@ -113,9 +119,12 @@ Dialog_Command_Error:
         Dim txtPassword As TextBox
 
         If sApp = "SS" Then
-            ' Load always starts the scheduler platform at the first item and does not read ldbp
-            ' back.
-            ComboPlatform_SS.SelectedIndex = 0
+            ' Load reads ldbp back and starts at the first item unless the second was saved.
+            If GetAttributeValueFromSSS(sApp, "ldbp") = "2" Then
+                ComboPlatform_SS.SelectedIndex = 1
+            Else
+                ComboPlatform_SS.SelectedIndex = 0
+            End If
         End If
         Select Case sApp
             Case "SS"
@@ -213,6 +222,7 @@ Dialog_Command_Error:
     ''' </summary>
     Private Function SaveAttributeValueToSSS(ByRef sApp As String, ByRef sKeyName As String, ByRef sValue As String) As Integer
         SaveAttributeValueToSSS = WritePrivateProfileString(sApp, sKeyName, sValue, strConfigFileNameWithPath)
+        If SaveAttributeValueToSSS = 0 Then blnSaveFailed = True
     End Function
 
     ''' <summary>
@@ -272,7 +282,11 @@ Dialog_Command_Error:
             SaveAttributeValueToSSS(sApp, "savepass", "0")
         End If
 
-        SaveAttributeValueToSSS(sApp, "autologin", "1")
+        If ChkSavePass.Checked And ChkAutoLogin.Checked Then
+            SaveAttributeValueToSSS(sApp, "autologin", "1")
+        Else
+            SaveAttributeValueToSSS(sApp, "autologin", "0")
+        End If
         'Write to sss file
         SaveAttributeValueToSSS(sApp, "mns", "1")
 
@@ -355,7 +369,7 @@ Dialog_Command_Error:
         If Len(txtLogpath_MS.Text) > 0 Then
             oBrowseFolder.SelectedPath = txtLogpath_MS.Text
         Else
-            oBrowseFolder.SelectedPath = Application.ExecutablePath & "\Log"
+            oBrowseFolder.SelectedPath = Application.StartupPath & "\Log"
         End If
         ' The dialog result is not checked. On Cancel, SelectedPath keeps the seeded value, so the
         ' box receives that value.
@@ -379,7 +393,7 @@ Dialog_Command_Error:
         If Len(txtLogpath_SS.Text) > 0 Then
             oBrowseFolder.SelectedPath = txtLogpath_SS.Text
         Else
-            oBrowseFolder.SelectedPath = Application.ExecutablePath & "\Log"
+            oBrowseFolder.SelectedPath = Application.StartupPath & "\Log"
         End If
         oBrowseFolder.ShowDialog(Me)
 
