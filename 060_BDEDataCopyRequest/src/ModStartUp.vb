@@ -55,6 +55,7 @@ Module ModStartUp
         sPwd = cmdLineArr(6)
         sERPBusComponent = cmdLineArr(7)
         sLogFile = cmdLineArr(8)
+        g_LOGPATH = sLogFile
         ' Throws on non-numeric text or values outside the Short range, which also ends in
         ' ErrHand.
         sInstanceNum = Int16.Parse(cmdLineArr(9))
@@ -67,9 +68,6 @@ Module ModStartUp
             Dim array As String() = cmdLineArr(12).Split("{"c)
             sDestinationTimeOut = array(0)
         End If
-
-        g_LOGPATH = sLogFile
-        LOGFILENAME = "BDERequestLog.log"
 
         sCmdLine = "adding to Hash"
         OKey = New System.Collections.Hashtable
