@@ -1,6 +1,6 @@
 ' Stand-in for the synchronizer host iBSrvSyn.exe, which is not in the repo. It does the host's
 ' part for SynchronizerDataCopyLN and no more, in one pass:
-'   iBSrvSyn.exe /F <configuration file> [/C SMS|SS]
+'   iBSrvSyn.exe /F <configuration file, quoted or not> [/C SMS|SS]
 ' reads the configuration (key=value lines, or the given section of a merge-and-split INI file)
 ' into a Collection, decodes the password as jalviDor encodes it, sets the status callback, calls
 ' XMLToDBUpdate.Initalize, then applies each *.xml message file waiting in the folder
@@ -15,7 +15,7 @@ Imports System.Xml
 Module Synchronizer
 
     Function Main() As Integer
-        Dim oMatch As Match = Regex.Match(Command(), "^\s*/F\s*(?<file>.+?)\s*(/C\s+(?<section>\S+))?\s*$")
+        Dim oMatch As Match = Regex.Match(Command(), "^\s*/F\s*""?(?<file>.+?)""?\s*(/C\s+(?<section>\S+))?\s*$")
         If Not oMatch.Success Then
             Console.Error.WriteLine("usage: iBSrvSyn.exe /F <configuration file> [/C SMS|SS]")
             Return 2
