@@ -494,7 +494,7 @@ StandardError:
 
         Else
             'run the config file
-            strArgs = " /F " & strConfigFileNameWithPath
+            strArgs = " /F """ & strConfigFileNameWithPath & """"
             ' Shell starts the program without waiting and returns its process ID.
             strFile = Shell("iBSrvSyn.exe " & strArgs, AppWinStyle.NormalFocus)
 
