@@ -45,7 +45,8 @@ Public Class MergeAndSplitTests
         Sql("syncdb1", "DELETE FROM S3BCDETAILS")
         Sql("syncdb1", "INSERT INTO S3BCDETAILS (tableid, productID, BCname, publisherBC) VALUES (230, '4009', 'MSClient1', 'PUB'), (240, '4009', 'MSClient2', 'PUB')")
         Sql("syncdb2", "DELETE FROM S3BCDETAILS")
-        Sql("syncdb2", "INSERT INTO S3BCDETAILS (tableid, productID, BCname, publisherBC) VALUES (203, '1028', 'SSClient', 'PUB')")
+        ' Client2 is part of the name MSClient2 and is a client of its own.
+        Sql("syncdb2", "INSERT INTO S3BCDETAILS (tableid, productID, BCname, publisherBC) VALUES (203, '1028', 'SSClient', 'PUB'), (204, '1028', 'Client2', 'PUB')")
         NewLib(New String() {"mns.sss", "[SMS]"}.Concat(Mobile.Skip(1)).Concat({"[SS]"}).Concat(Scheduler.Skip(1)).ToArray())
         WithSelector(Sub(f)
                          SelectRows(f, "mns.sss")
@@ -60,8 +61,8 @@ Public Class MergeAndSplitTests
                                        "product=1028 dsn=syncdb2 user=sync password=syncpw dbtype=1"},
                                       File.ReadAllLines(Path.Combine(AppDir, "RunServer.log")))
                          Dim sDispatcher As String = Path.Combine(AppDir, "OAComponents", "PUB")
-                         Assert.Contains("consumers=MSClient1;MSClient2;SSClient", File.ReadAllLines(Path.Combine(sDispatcher, "eventdispatcher.properties")))
-                         WaitFor(Function() ReadIfThere(Path.Combine(sDispatcher, "eventdispatcher.log")).Contains("dispatching PUB to MSClient1, MSClient2, SSClient"), "the dispatcher of PUB")
+                         Assert.Contains("consumers=MSClient1;MSClient2;Client2;SSClient", File.ReadAllLines(Path.Combine(sDispatcher, "eventdispatcher.properties")))
+                         WaitFor(Function() ReadIfThere(Path.Combine(sDispatcher, "eventdispatcher.log")).Contains("dispatching PUB to MSClient1, MSClient2, Client2, SSClient"), "the dispatcher of PUB")
                      End Sub)
     End Sub
 
@@ -114,21 +115,36 @@ Public Class MergeAndSplitTests
 
     <Fact>
     Public Sub EditMergeAndSplit_LoadsEachSectionAndSavesItBack()
-        NewLib(New String() {"mns.sss", "[SMS]"}.Concat(Mobile.Skip(1)).Concat({"[SS]"}).Concat(Scheduler.Skip(1)).ToArray())
+        ' The scheduler on the second platform (ldbp=2).
+        NewLib(New String() {"mns.sss", "[SMS]"}.Concat(Mobile.Skip(1)).Concat({"[SS]"}).Concat(Scheduler.Skip(1).Select(Function(s) If(s = "ldbp=1", "ldbp=2", s))).ToArray())
         WithSelector(Sub(f)
                          SelectRows(f, "mns.sss")
                          Dim sLoaded As String() = Nothing
-                         Answering(Sub() f.mnuUpdate.PerformClick(),
-                                   Sub(w)
-                                       Dim e As frmEditConfigurationMergeSplit = DirectCast(w, frmEditConfigurationMergeSplit)
-                                       sLoaded = {e.txtdsn_MS.Text, e.txtdsn_SS.Text, e.txtpassword_SS.Text, e.txtwebdirectory.Text}
-                                       e.txtmachine_SS.Text = "dbhost2"
-                                       e.bOk.PerformClick()
-                                   End Sub)
+                         Dim bKeptOpen As Boolean
+                         ' An OK refused for an empty web directory keeps the form and its edits open.
+                         Dim sShown As List(Of String) =
+                             Answering(Sub() f.mnuUpdate.PerformClick(),
+                                       Sub(w)
+                                           Dim e As frmEditConfigurationMergeSplit = DirectCast(w, frmEditConfigurationMergeSplit)
+                                           sLoaded = {e.txtdsn_MS.Text, e.txtdsn_SS.Text, e.txtpassword_SS.Text, e.txtwebdirectory.Text}
+                                           e.txtmachine_SS.Text = "dbhost2"
+                                           e.txtwebdirectory.Text = ""
+                                           e.bOk.PerformClick()
+                                           bKeptOpen = e.Visible
+                                           e.txtwebdirectory.Text = AppDir
+                                           e.bOk.PerformClick()
+                                       End Sub,
+                                       Click("OK"))
+                         Assert.Equal({"Please enter the web directory."}, sShown)
+                         Assert.True(bKeptOpen)
                          Assert.Equal({"syncdb1", "syncdb2", "syncpw", AppDir}, sLoaded)
                          Dim sLines As String() = LibFile("mns.sss")
                          Dim iSS As Integer = Array.IndexOf(sLines, "[SS]")
                          Assert.Contains("dbmachinename=dbhost2", sLines.Skip(iSS))
+                         Assert.Contains("ldbp=2", sLines.Skip(iSS))
+                         ' Auto Login is saved as the box shows it (off in both sections).
+                         Assert.Contains("autologin=0", sLines.Take(iSS))
+                         Assert.Contains("autologin=0", sLines.Skip(iSS))
                          Assert.Contains("password=rxobqv", sLines.Take(iSS))
                          Assert.Contains("dsn=syncdb1", sLines.Take(iSS))
                      End Sub)

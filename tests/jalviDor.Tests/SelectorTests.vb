@@ -100,6 +100,15 @@ Public Class SelectorTests
                          Assert.Contains("SatelliteAppln=4009", sLines)
                          Assert.Contains("password=rxobqv", sLines)
                          Assert.Equal("syncdb3", Cells(f, "alpha.sss")(2))
+                         ' A change of the database machine alone is saved too.
+                         SelectRows(f, "alpha.sss")
+                         Answering(Sub() f.mnuUpdate.PerformClick(),
+                                   Sub(w)
+                                       Dim e As frmEditConfiguration = DirectCast(w, frmEditConfiguration)
+                                       e.txtmachine.Text = "dbhost"
+                                       e.cmdOK.PerformClick()
+                                   End Sub)
+                         Assert.Contains("dbmachinename=dbhost", LibFile("alpha.sss"))
                      End Sub)
     End Sub
 
