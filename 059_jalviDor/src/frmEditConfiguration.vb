@@ -798,7 +798,6 @@ cmdBrowseWebDir_Click_Error:
             IsLNBackend = True
             bLNbackend = True
         End If
-        OdbcConn.Close()
 IsLNBackendErr:
         If OdbcConn IsNot Nothing Then OdbcConn.Close()
         Exit Function
