@@ -146,10 +146,12 @@ standarderror:
                         ' matches, but "dsn =x" does not.
                         strArgName = LCase(Strings.Left(line, intIndex - 1))
                         strArgValue = Trim(Strings.Right(line, Len(line) - intIndex))
-                        ' Columns are filled by position, and SubItems(0) is the file name.
-                        ' Insert(n) needs at least n subitems already present or it raises an
-                        ' error, so each key only lands in its own column when the lower columns
-                        ' exist. A repeated key overwrites its column.
+                        ' Columns are filled by position, and SubItems(0) is the file name. The
+                        ' row first gets a blank subitem per column, so each key lands in its own
+                        ' column whatever keys come before it. A repeated key overwrites its column.
+                        Do While lvListItem.SubItems.Count < LVConfig.Columns.Count
+                            lvListItem.SubItems.Add("")
+                        Loop
                         Select Case strArgName
                             Case "satelliteappln"
 
@@ -440,7 +442,7 @@ StandardError:
 
                     End If
                 Else
-                    If strProduct = argsArray(index + 1).iProductID Or argsArray(index + 1).iProductID = 4010 Then 'invalid product
+                    If strProduct = argsArray(index + 1).iProductID Or argsArray(index + 1).iProductID = 4010 Or argsArray(index + 1).iProductID = 0 Then 'invalid product
                         MsgBox("invalid products for Merge and split")
                         Exit Sub
                     ElseIf argsArray(index + 1).iProductID = "4009" Then
@@ -532,19 +534,19 @@ StandardError:
         For intIndex = 0 To LVConfig.Items.Count - 1
             If LVConfig.Items(intIndex).Selected Then
 
-                If argsArray(intIndex).iProductID = "4010" Then
+                If argsArray(intIndex + 1).iProductID = "4010" Then
                     Continue For
                 End If
 
-                If argsArray(intIndex).iDBtype = 2 Then
-                    DSN = getTNSName(argsArray(intIndex).sDsn, argsArray(intIndex).sUser, argsArray(intIndex).sPwd)
+                If argsArray(intIndex + 1).iDBtype = 2 Then
+                    DSN = getTNSName(argsArray(intIndex + 1).sDsn, argsArray(intIndex + 1).sUser, argsArray(intIndex + 1).sPwd)
                 Else
-                    DSN = argsArray(intIndex).sDsn
+                    DSN = argsArray(intIndex + 1).sDsn
                 End If
-                If IsLNApplication(DSN, argsArray(intIndex).sUser, argsArray(intIndex).sPwd) = False Then Exit Sub
+                If IsLNApplication(argsArray(intIndex + 1).sDsn, argsArray(intIndex + 1).sUser, argsArray(intIndex + 1).sPwd) = False Then Exit Sub
                 ' Each new argument is put in front. Rows A then B therefore give the arguments
                 ' "B…" "A…", the reverse of list order.
-                line = """" & argsArray(intIndex).iProductID & ";" & DSN & ";" & argsArray(intIndex).sUser & ";" & argsArray(intIndex).sPwd & ";" & argsArray(intIndex).iDBtype & """" & " " & line
+                line = """" & argsArray(intIndex + 1).iProductID & ";" & DSN & ";" & argsArray(intIndex + 1).sUser & ";" & argsArray(intIndex + 1).sPwd & ";" & argsArray(intIndex + 1).iDBtype & """" & " " & line
             End If
         Next intIndex
         ' Runs minimized without focus and does not wait for the batch file to finish.

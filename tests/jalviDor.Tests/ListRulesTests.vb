@@ -9,7 +9,7 @@ Public Class ListRulesTests
         WithSelector(Sub(f)
                          Dim oPlain As ListViewItem = f.LVConfig.FindItemWithText("plain.sss")
                          Dim oMnS As ListViewItem = f.LVConfig.FindItemWithText("mns.sss")
-                         Assert.Equal({"plain.sss", "DORVODOR Service Scheduler", "syncdb2"},
+                         Assert.Equal({"plain.sss", "DORVODOR Service Scheduler", "syncdb2", "", "", "", ""},
                                       oPlain.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))
                          Assert.False(oPlain.Font.Bold)
                          Assert.True(oMnS.Font.Bold)

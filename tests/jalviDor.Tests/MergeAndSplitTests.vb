@@ -67,6 +67,30 @@ Public Class MergeAndSplitTests
     End Sub
 
     <Fact>
+    Public Sub RunJavaServer_StartsTheServerWithEachSelectedConfiguration()
+        For Each sDb As String In {"syncdb1", "syncdb2"}
+            Sql(sDb, "DELETE FROM tsparameters")
+            Sql(sDb, "INSERT INTO tsparameters (COMP, backendversion) VALUES (100, 6)")
+        Next
+        ' The scheduler on the second platform (ldbp=2), whose server is given the server name.
+        NewLib(Mobile, Scheduler.Select(Function(s) If(s = "ldbp=1", "ldbp=2", s)).ToArray())
+        Dim sServer As String
+        Using oConn As New System.Data.Odbc.OdbcConnection("DSN=syncdb2;UID=sync;PWD=syncpw;")
+            oConn.Open()
+            sServer = oConn.DataSource
+        End Using
+        WithSelector(Sub(f)
+                         ' The menu item is hidden; its handler is what it would run.
+                         SelectRows(f, "mobile.sss", "scheduler.sss")
+                         Assert.Empty(Answering(Sub() f.mnuExecuteJS_Click(f.mnuExecuteJS, EventArgs.Empty)))
+                         WaitFor(Function() ReadIfThere(Path.Combine(AppDir, "RunServer.log")).Contains("product="), "RunServer.bat")
+                         Assert.Equal({"product=1028 dsn=" & sServer & " user=sync password=syncpw dbtype=2",
+                                       "product=4009 dsn=syncdb1 user=sync password=syncpw dbtype=1", "start: 2 configuration(s)"},
+                                      File.ReadAllLines(Path.Combine(AppDir, "RunServer.log")).OrderBy(Function(s) s))
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MergeAndSplit_RegistersThePublisherMarksBothDatabasesAndWritesTheFile()
         Sql("syncdb1", "DELETE FROM S3BCDETAILS")
         Sql("syncdb1", "INSERT INTO S3BCDETAILS (tableid, productID, BCname) VALUES (230, '4009', 'MSClient'), (999, '4009', 'Other')")
@@ -110,6 +134,19 @@ Public Class MergeAndSplitTests
                          Dim sShown As List(Of String) = Answering(Sub() f._tbNED_Button4.PerformClick(), Click("OK"))
                          Assert.Equal({"invalid products for Merge and split"}, sShown)
                          Assert.False(File.Exists(Path.Combine(LibDir, "Default_M&S.sss")))
+
+                         ' After a pair was taken (its dialog closed unused), an unknown product
+                         ' that follows a known one in the list is refused too.
+                         File.WriteAllLines(Path.Combine(LibDir, "mobile.sss"), Mobile.Skip(1))
+                         f.mnuRefresh.PerformClick()
+                         SelectRows(f, "mobile.sss", "scheduler.sss")
+                         Assert.Empty(Answering(Sub() f._tbNED_Button4.PerformClick(), Sub(w) w.Close()))
+                         Dim sPair As String() = f.LVConfig.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).Where(Function(n) n <> "mobile.sss").ToArray()
+                         File.WriteAllLines(Path.Combine(LibDir, sPair(0)), Scheduler.Skip(1))
+                         File.WriteAllLines(Path.Combine(LibDir, sPair(1)), Config("", "5555", "syncdb2", LogSS, "").Skip(1))
+                         f.mnuRefresh.PerformClick()
+                         SelectRows(f, sPair)
+                         Assert.Equal({"invalid products for Merge and split"}, Answering(Sub() f._tbNED_Button4.PerformClick()))
                      End Sub)
     End Sub
 

@@ -49,9 +49,11 @@ Public Class SelectorTests
         NewLib(Alpha, Beta)
         WithSelector(Sub(f)
                          SelectRows(f, "beta.sss")
-                         File.WriteAllLines(Path.Combine(LibDir, "gamma.sss"), {"SatelliteAppln=4010", "dsn=syncdb1"})
+                         ' Keys in another order, and a column (database) left out.
+                         File.WriteAllLines(Path.Combine(LibDir, "gamma.sss"), {"user=sync", "dsn=syncdb1", "SatelliteAppln=4010"})
                          f.mnuRefresh.PerformClick()
                          Assert.Equal({"alpha.sss", "beta.sss", "gamma.sss"}, Rows(f))
+                         Assert.Equal({"gamma.sss", "DORVODOR eService", "syncdb1", "", "sync", "", ""}, Cells(f, "gamma.sss"))
                          Assert.Equal({"beta.sss"}, f.LVConfig.SelectedItems.Cast(Of ListViewItem)().Select(Function(i) i.Text))
                          Assert.Equal(Path.Combine(LibDir, "beta.sss"), Path.GetFullPath(strConfigFileNameWithPath.Replace("\", "/")))
                      End Sub)
