@@ -54,8 +54,8 @@ Public Class XMLToDBUpdate
             sCheckPoint = "getting connection..."
             g_Connection = OpenDatabaseConnection(sDSN, sUserName, sPwd)
 
-            ' Oracle statements run inside a PL/SQL block and each needs ";"; SQL Server
-            ' statements need none.
+            ' Oracle statements inside a PL/SQL block each need ";", and one sent alone must not
+            ' end with it; SQL Server statements need none.
             If (g_DatabaseType = DB_TYPE.ORACLE) Then
                 sOracleDelimitor = ";"
 
@@ -618,7 +618,7 @@ Public Class XMLToDBUpdate
                     ' A delete fills only sDeleteStmt and leaves sSelectStmt empty. That empty
                     ' select is what makes ExecuteSQLCommands run the bare DELETE.
                     If g_BDEActionTaken = "delete" Or sRowActionType = "delete" Then
-                        oSQLCmd.sDeleteStmt = sCmdDelete & " " & sWhereSQL & sOracleDelimitor
+                        oSQLCmd.sDeleteStmt = sCmdDelete & " " & sWhereSQL
                         oSQLCmd.sUpdateStmt = ""
                         oSQLCmd.sInsertStmt = ""
                         oSQLCmd.sSelectStmt = ""
@@ -659,7 +659,7 @@ Public Class XMLToDBUpdate
             sWhereSQL = PrepareWhereCondition(oTempTableData.BDEName, sTempSQL, iRowCount, oFieldsCollection, sSelectStmt)
             oSQLCmd.eType = ""
             If g_BDEActionTaken = "delete" Or oTempTableData.BDEActionType = "delete" Then
-                oSQLCmd.sDeleteStmt = sCmdDelete & " " & sWhereSQL & sOracleDelimitor
+                oSQLCmd.sDeleteStmt = sCmdDelete & " " & sWhereSQL
                 oSQLCmd.sUpdateStmt = ""
                 oSQLCmd.sInsertStmt = ""
                 oSQLCmd.sSelectStmt = ""
@@ -1002,6 +1002,8 @@ Public Class XMLToDBUpdate
 
             oTempCmd = Nothing
             BuildEnumCollection = Nothing
+        Finally
+            If oTempConn IsNot Nothing Then oTempConn.Close()
         End Try
 
     End Function
@@ -1818,18 +1820,19 @@ Public Class XMLToDBUpdate
                     oXMLDoc_Main.SelectSingleNode("ROOT").AppendChild(GetXMLNode(oXMLDoc_Main, sCurrFieldname, sFieldValue))
                 End If
 
-                ' Fields are appended to ROOT before the table check, so the import below takes
-                ' every field collected so far.
+                ' Fields are appended to ROOT before the table check, so the import below leaves
+                ' out the last one, the first field of the next table, where the recursive call
+                ' starts.
                 If (sCurTableName <> sTableName) And (sCurTableName <> "") And (sTableName <> "") Then
                     ''merge serviceContract XML with servicecontractline XML i.e prevdata with currentData
-                    For icount = 0 To oXMLDoc_Main.SelectSingleNode("ROOT").ChildNodes.Count - 1
+                    For icount = 0 To oXMLDoc_Main.SelectSingleNode("ROOT").ChildNodes.Count - 2
                         sCheckpoint = "Merging the first XML"
                         oXMLDoc.SelectSingleNode("VOMasterData/" & sCurTableName & "/" & sPrevTableName).AppendChild(oXMLDoc.ImportNode(oXMLDoc_Main.SelectSingleNode("ROOT").ChildNodes(icount), True))
                     Next
 
                     sCheckpoint = "Writing the XML to file"
 
-                    sXMLPath = General.g_WebDirectoryPath & "\" & sCurTableName & "-" & sDateTimeStr & ".xml"
+                    sXMLPath = GetChangeXMLPath(sCurTableName, sDateTimeStr)
 
                     ' Saves as the table name, a hyphen and the timestamp with .xml under
                     ' g_WebDirectoryPath, which Initalize ended with the company number.
@@ -1858,7 +1861,7 @@ Public Class XMLToDBUpdate
             Next
 
             sCheckpoint = "Writing the XML to file"
-            sXMLPath = General.g_WebDirectoryPath & "\" & sXMLPath & "-" & sDateTimeStr & ".xml"
+            sXMLPath = GetChangeXMLPath(sXMLPath, sDateTimeStr)
             oXMLDoc.Save(sXMLPath)
 
             WriteChangeDataXMLForMobileService = True
@@ -1871,6 +1874,20 @@ Public Class XMLToDBUpdate
         End Try
     End Function
 
+
+    ''' <summary>
+    ''' The change file's path: the table name, a hyphen and the time, with "_1", "_2" ... added
+    ''' while a file of that name is there, so that a file written in the same second for the
+    ''' same table does not overwrite an earlier one.
+    ''' </summary>
+    Private Function GetChangeXMLPath(ByVal sTableName As String, ByVal sDateTimeStr As String) As String
+        Dim iCount As Integer
+        GetChangeXMLPath = General.g_WebDirectoryPath & "\" & sTableName & "-" & sDateTimeStr & ".xml"
+        While GetFileInfo(GetChangeXMLPath).Exists
+            iCount = iCount + 1
+            GetChangeXMLPath = General.g_WebDirectoryPath & "\" & sTableName & "-" & sDateTimeStr & "_" & iCount & ".xml"
+        End While
+    End Function
 
     ''' <summary>
     ''' Creates the attribute with the given name and value
@@ -2125,9 +2142,9 @@ Public Class XMLToDBUpdate
 
             While oReader.Read
                 sTableName = oReader.Item("tablename")
-                ' All deletes go in one command; on Oracle the delimiter ends each one, on SQL
-                ' Server the line breaks separate them. Rows written by MakeSQL carry upd_flag 0,
-                ' so they are not removed here.
+                ' All deletes go in one command; on Oracle the delimiter ends each one inside a
+                ' BEGIN ... END block, on SQL Server the line breaks separate them. Rows written
+                ' by MakeSQL carry upd_flag 0, so they are not removed here.
                 sTempSQL = sTempSQL & "DELETE FROM " & sTableName & " WHERE upd_Flag = 1" & sOracleDelimitor & vbCrLf
 
             End While
@@ -2137,6 +2154,7 @@ Public Class XMLToDBUpdate
             oCmd.Parameters.Clear()
 
             If sTempSQL.Length > 0 Then
+                If g_DatabaseType = DB_TYPE.ORACLE Then sTempSQL = "BEGIN" & vbCrLf & sTempSQL & "END;"
                 oCmd.CommandText = sTempSQL
                 oCmd.ExecuteNonQuery()
                 sCmd = "Delete where upd_Flag = 1 DONE"
@@ -2216,9 +2234,9 @@ Public Class XMLToDBUpdate
             End If
 
             If iImplimentationType = General.IMPLIMENTATIONTYPE.BOLBOR Then
-                sSQL = sSQL & " where ERPTableIDBOLBOR = ?" & sOracleDelimitor
+                sSQL = sSQL & " where ERPTableIDBOLBOR = ?"
             Else
-                sSQL = sSQL & " where ERPTableIDBStudio = ?" & sOracleDelimitor
+                sSQL = sSQL & " where ERPTableIDBStudio = ?"
             End If
 
             oCmd.CommandText = sSQL

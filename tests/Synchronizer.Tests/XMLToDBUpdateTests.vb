@@ -115,7 +115,15 @@ Public Class XMLToDBUpdateTests
 
     <Fact>
     Public Sub EnumFieldStoresTheValueOfTheNameAndZeroForNone()
-        Assert.True(Started().UpdateDatabseFromXML(Message("create", False,
+        ' The enum names are read on a connection of their own, closed once read: only the
+        ' updater's connection stays open.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Dim sConnections As String = "SELECT COUNT(*) FROM information_schema.PROCESSLIST WHERE USER = 'sync' AND DB = 'synctest'"
+        Dim iBefore As Integer = CInt(oDB.Rows(sConnections).Single())
+        Dim oUpdater = Started()
+        Assert.Equal(iBefore + 1, CInt(oDB.Rows(sConnections).Single()))
+        Assert.True(oUpdater.UpdateDatabseFromXML(Message("create", False,
             Contract("create", "C001", <status>closed</status>), Contract("create", "C002", <status></status>))))
 
         Assert.Equal({"C001|3", "C002|0"}, oDB.Rows("SELECT CONTRACT, STAT FROM SCONTRACT ORDER BY CONTRACT"))
@@ -157,7 +165,8 @@ Public Class XMLToDBUpdateTests
         Dim sWebDir As String = Path.Combine(sWork, "web", "100")
         Directory.CreateDirectory(sWebDir)
 
-        Assert.True(Started(Configuration("4009")).UpdateDatabseFromXML(oCreateC001))
+        Dim oUpdater = Started(Configuration("4009"))
+        Assert.True(oUpdater.UpdateDatabseFromXML(oCreateC001))
 
         Assert.Equal({"100|C001"}, oDB.Rows("SELECT COMP, CONTRACT FROM SCONTRACT"))
         Assert.Equal({"100|C001|10"}, oDB.Rows("SELECT COMP, CONTRACT, LINE FROM SCONTRACTLINE"))
@@ -167,6 +176,16 @@ Public Class XMLToDBUpdateTests
         Assert.Equal({"C001", "10", "I"}, {oKey.@CONTRACT, oKey.@LINE, oKey.@STATUS})
         Assert.Equal("PUMP-1", oKey.<ITEM>.Value)
         Assert.Single(Directory.GetFiles(sWebDir, "SCONTRACT-*.xml"))
+
+        ' Two contracts with a line each: a file per record and table (none overwritten, though
+        ' written within the second), each with the fields of its own table only.
+        Assert.True(oUpdater.UpdateDatabseFromXML(Message("change", False,
+            Contract("change", "C001", <description>Renewed</description>, Line("change", 10, "PUMP-2")),
+            Contract("create", "C002", <description>Second</description>, Line("create", 20, "VALVE-7")))))
+        Assert.Equal(3, Directory.GetFiles(sWebDir, "SCONTRACTLINE-*.xml").Length)
+        Assert.Equal({"C001 CONTRACT DSCA", "C001 CONTRACT DSCA STAT STDT", "C002 CONTRACT DSCA"},
+                     Directory.GetFiles(sWebDir, "SCONTRACT-*.xml").Select(Function(f) XDocument.Load(f).Root.Element("SCONTRACT").Element("CONTRACT")) _
+                         .Select(Function(r) r.@CONTRACT & " " & String.Join(" ", r.Elements().Select(Function(e) e.Name.LocalName))).OrderBy(Function(t) t))
     End Sub
 
     <Fact>
