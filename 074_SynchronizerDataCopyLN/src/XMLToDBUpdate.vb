@@ -1882,10 +1882,11 @@ Public Class XMLToDBUpdate
     ''' </summary>
     Private Function GetChangeXMLPath(ByVal sTableName As String, ByVal sDateTimeStr As String) As String
         Dim iCount As Integer
-        GetChangeXMLPath = General.g_WebDirectoryPath & "\" & sTableName & "-" & sDateTimeStr & ".xml"
+        Dim sName As String = General.g_WebDirectoryPath & "\" & sTableName & "-" & sDateTimeStr
+        GetChangeXMLPath = sName & ".xml"
         While GetFileInfo(GetChangeXMLPath).Exists
             iCount = iCount + 1
-            GetChangeXMLPath = General.g_WebDirectoryPath & "\" & sTableName & "-" & sDateTimeStr & "_" & iCount & ".xml"
+            GetChangeXMLPath = sName & "_" & iCount & ".xml"
         End While
     End Function
 
